@@ -1,0 +1,11 @@
+Imports System.Windows.Forms
+
+''' <summary>
+''' Fixed-size topmost confirmation dialog; OK simply closes it.
+''' </summary>
+Public Class FauxMsgBox
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
