@@ -2,7 +2,7 @@ Option Compare Text
 
 Public Class PlayerInterface
     Public labelList As New List(Of Label)
-    Private Sub PlayerInterface_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PlayerInterface_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         myToolTip.SetToolTip(moveUpButton, "Move Player Up")
         myToolTip.SetToolTip(moveDownButton, "Move Player Down")
         myToolTip.SetToolTip(removePlayerButton, "Remove Player From Roster")
