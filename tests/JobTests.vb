@@ -104,7 +104,7 @@ Public Class JobTests
                 Dim stats As TeamStatsForm = OpenForm(Of TeamStatsForm)()
                 Assert.Equal("Detailed Statistics: " & opponent(1), stats.Text)
                 Assert.Equal(opponent(4), stats.oPointsRankLabel.Text)
-                Assert.Equal(Val(opponent(24)), Val(stats.dInterceptionsCaughtLabel.Text), 3)
+                Assert.Equal(CSng(Val(opponent(24))), CSng(stats.dInterceptionsCaughtLabel.Text))
 
                 Mouse(row.teamLogoPictureBox, "OnClick")
                 Assert.Equal("Los Angeles Rams", stats.teamNameLabel.Text)
