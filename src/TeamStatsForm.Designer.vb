@@ -156,7 +156,7 @@ Partial Class TeamStatsForm
         Me.oPointsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.oPointsLabel.Location = New System.Drawing.Point(6, 22)
         Me.oPointsLabel.Name = "oPointsLabel"
-        Me.oPointsLabel.Size = New System.Drawing.Size(88, 26)
+        Me.oPointsLabel.Size = New System.Drawing.Size(88, 36)
         Me.oPointsLabel.TabIndex = 14
         Me.oPointsLabel.Text = "00.0"
         Me.oPointsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -198,7 +198,7 @@ Partial Class TeamStatsForm
         Me.oTotalYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.oTotalYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.oTotalYardsLabel.Name = "oTotalYardsLabel"
-        Me.oTotalYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.oTotalYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.oTotalYardsLabel.TabIndex = 16
         Me.oTotalYardsLabel.Text = "000.0"
         Me.oTotalYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -230,7 +230,7 @@ Partial Class TeamStatsForm
         Me.oPassYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.oPassYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.oPassYardsLabel.Name = "oPassYardsLabel"
-        Me.oPassYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.oPassYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.oPassYardsLabel.TabIndex = 16
         Me.oPassYardsLabel.Text = "000.0"
         Me.oPassYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -262,7 +262,7 @@ Partial Class TeamStatsForm
         Me.oRushYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.oRushYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.oRushYardsLabel.Name = "oRushYardsLabel"
-        Me.oRushYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.oRushYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.oRushYardsLabel.TabIndex = 16
         Me.oRushYardsLabel.Text = "000.0"
         Me.oRushYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -294,7 +294,7 @@ Partial Class TeamStatsForm
         Me.dRushYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dRushYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.dRushYardsLabel.Name = "dRushYardsLabel"
-        Me.dRushYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dRushYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.dRushYardsLabel.TabIndex = 16
         Me.dRushYardsLabel.Text = "000.0"
         Me.dRushYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -326,7 +326,7 @@ Partial Class TeamStatsForm
         Me.dPassYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dPassYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.dPassYardsLabel.Name = "dPassYardsLabel"
-        Me.dPassYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dPassYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.dPassYardsLabel.TabIndex = 16
         Me.dPassYardsLabel.Text = "000.0"
         Me.dPassYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -358,7 +358,7 @@ Partial Class TeamStatsForm
         Me.dTotalYardsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dTotalYardsLabel.Location = New System.Drawing.Point(1, 24)
         Me.dTotalYardsLabel.Name = "dTotalYardsLabel"
-        Me.dTotalYardsLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dTotalYardsLabel.Size = New System.Drawing.Size(115, 36)
         Me.dTotalYardsLabel.TabIndex = 16
         Me.dTotalYardsLabel.Text = "000.0"
         Me.dTotalYardsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -390,7 +390,7 @@ Partial Class TeamStatsForm
         Me.dPointsLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dPointsLabel.Location = New System.Drawing.Point(6, 22)
         Me.dPointsLabel.Name = "dPointsLabel"
-        Me.dPointsLabel.Size = New System.Drawing.Size(88, 26)
+        Me.dPointsLabel.Size = New System.Drawing.Size(88, 36)
         Me.dPointsLabel.TabIndex = 14
         Me.dPointsLabel.Text = "00.0"
         Me.dPointsLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -422,7 +422,7 @@ Partial Class TeamStatsForm
         Me.dRushPointsAllowedLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dRushPointsAllowedLabel.Location = New System.Drawing.Point(1, 24)
         Me.dRushPointsAllowedLabel.Name = "dRushPointsAllowedLabel"
-        Me.dRushPointsAllowedLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dRushPointsAllowedLabel.Size = New System.Drawing.Size(115, 36)
         Me.dRushPointsAllowedLabel.TabIndex = 16
         Me.dRushPointsAllowedLabel.Text = "00.0"
         Me.dRushPointsAllowedLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -443,7 +443,7 @@ Partial Class TeamStatsForm
         Me.dPassPointsAllowedLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dPassPointsAllowedLabel.Location = New System.Drawing.Point(1, 24)
         Me.dPassPointsAllowedLabel.Name = "dPassPointsAllowedLabel"
-        Me.dPassPointsAllowedLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dPassPointsAllowedLabel.Size = New System.Drawing.Size(115, 36)
         Me.dPassPointsAllowedLabel.TabIndex = 16
         Me.dPassPointsAllowedLabel.Text = "00.0"
         Me.dPassPointsAllowedLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
@@ -464,7 +464,7 @@ Partial Class TeamStatsForm
         Me.dFieldGoalsAllowedLabel.Font = New System.Drawing.Font("Courier New", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dFieldGoalsAllowedLabel.Location = New System.Drawing.Point(1, 24)
         Me.dFieldGoalsAllowedLabel.Name = "dFieldGoalsAllowedLabel"
-        Me.dFieldGoalsAllowedLabel.Size = New System.Drawing.Size(115, 26)
+        Me.dFieldGoalsAllowedLabel.Size = New System.Drawing.Size(115, 36)
         Me.dFieldGoalsAllowedLabel.TabIndex = 16
         Me.dFieldGoalsAllowedLabel.Text = "0.00"
         Me.dFieldGoalsAllowedLabel.TextAlign = System.Drawing.ContentAlignment.TopCenter
