@@ -52,28 +52,10 @@ Public Class NewTeamForm
 
     ''' <summary>
     ''' Runs on every close, even without a new team, rewriting USERS_TEAM_FILE from the main form's
-    ''' player controls. Errors are shown but do not stop the close.
+    ''' player controls through saveTeam. Errors are shown but do not stop the close.
     ''' </summary>
     Private Sub NewTeamForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Try
-            'rewrite the file
-            Dim dataRow As DataRow
-            'clear the users team dataset
-            My.Forms.MainForm.usersTeamDataSet.Tables(0).Clear()
-            For Each element As PlayerInterface In My.Forms.MainForm.playerInterfaceList
-                dataRow = My.Forms.MainForm.PlayersTable.NewRow
-                dataRow(0) = element.playerNameLabel.Text
-                dataRow(1) = element.playerPositionLabel.Text
-                dataRow(2) = element.Tag
-                My.Forms.MainForm.usersTeamDataSet.Tables(0).Rows.Add(dataRow)
-            Next
-
-            'save dataset
-            My.Forms.MainForm.usersTeamDataSet.AcceptChanges()
-            My.Forms.MainForm.usersTeamDataSet.WriteXml(My.Forms.MainForm.USERS_TEAM_FILE, XmlWriteMode.WriteSchema)
-        Catch ex As Exception
-            MsgBox("Error in method: " + ex.TargetSite.ToString + vbCrLf + "Error: " + ex.Message)
-        End Try
+        My.Forms.MainForm.saveTeam()
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
